@@ -1,0 +1,71 @@
+Imports unvell
+
+Partial Class 录入
+    Inherits Sunny.UI.UIPage
+
+    Friend WithEvents Grid As ReoGrid.ReoGridControl
+    Friend WithEvents CB As UICheckBox
+    Friend WithEvents YyTB As UITextBox
+    Friend WithEvents HC3TB As UITextBox
+    Friend WithEvents XmTB As UITextBox
+    Friend WithEvents ZyhTB As UITextBox
+    Friend WithEvents XbCB As UIComboBox
+    Friend WithEvents ChTB As UITextBox
+    Friend WithEvents NlTB As UITextBox
+    Friend WithEvents XMLabel As UILabel
+    Friend WithEvents ZyhLabel As UILabel
+    Friend WithEvents XbLabel As UILabel
+    Friend WithEvents NlLabel As UILabel
+    Friend WithEvents ChLabel As UILabel
+    Friend WithEvents RqDTP As UIDatePicker
+    Friend WithEvents UiGroupBox3 As UIGroupBox
+    Friend WithEvents UiGroupBox2 As UIGroupBox
+    Friend WithEvents Label54 As Label
+    Friend WithEvents Label46 As Label
+    Friend WithEvents Label50 As Label
+    Friend WithEvents HzhybLB As Label
+    Friend WithEvents Label45 As Label
+    Friend WithEvents Label6 As Label
+    Friend WithEvents Label3 As Label
+    Friend WithEvents XbTB As UITextBox
+    Friend WithEvents HzhybTB As UITextBox
+    Friend WithEvents txyTB As UITextBox
+    Friend WithEvents TzTB As UITextBox
+    Friend WithEvents QzhybTB As UITextBox
+    Friend WithEvents HctTB As UITextBox
+    Friend WithEvents CllTB As UITextBox
+    Friend WithEvents CaRB2 As UIRadioButton
+    Friend WithEvents CaRB1 As UIRadioButton
+    Friend WithEvents Label2 As Label
+    Friend WithEvents Label4 As Label
+    Friend WithEvents Label7 As Label
+    Friend WithEvents Label9 As Label
+    Friend WithEvents Label10 As Label
+    Friend WithEvents Label11 As Label
+    Friend WithEvents LgfsTB As UITextBox
+    Friend WithEvents CaclbTB As UITextBox
+    Friend WithEvents SjzljlTB As UITextBox
+    Friend WithEvents LHhctTB As UITextBox
+    Friend WithEvents TgbTB As UITextBox
+    Friend WithEvents HbTB As UITextBox
+    Friend WithEvents SjclTB As UITextBox
+    Friend WithEvents Jys4TB As UITextBox
+    Friend WithEvents UiGroupBox4 As UIGroupBox
+    Friend WithEvents UiGroupBox5 As UIGroupBox
+    Friend WithEvents Label39 As Label
+    Friend WithEvents Label36 As Label
+    Friend WithEvents Label38 As Label
+    Friend WithEvents Label20 As Label
+    Friend WithEvents Label24 As Label
+    Friend WithEvents Label25 As Label
+    Friend WithEvents Label26 As Label
+    Friend WithEvents Label40 As Label
+    Friend WithEvents Label35 As Label
+    Friend WithEvents Label37 As Label
+    Friend WithEvents Label34 As Label
+    Friend WithEvents Label21 As Label
+    Friend WithEvents Label22 As Label
+    Friend WithEvents Label23 As Label
+    Friend WithEvents Na09TB As UITextBox
+    Friend WithEvents Glu5TB As UITextBox
+End Class
