@@ -1,4 +1,4 @@
-Imports System.IO
+Imports IO = System.IO
 Imports unvell.ReoGrid
 Imports unvell.ReoGrid.CellTypes
 Imports unvell.ReoGrid.IO

@@ -1,0 +1,30 @@
+Public Class DBOperationTests
+    Inherits TestSupport
+
+    <Fact>
+    Public Sub QueryGivesItsTable()
+        Dim table As DataTable = DBOperation.DBOperate("SELECT 用户名,权限 FROM 用户")
+        Assert.Equal(1, table.Rows.Count)
+        Assert.Equal("管理员", table.Rows(0)("权限"))
+    End Sub
+
+    <Fact>
+    Public Sub ChangesGiveNothingAndTakeEffect()
+        Assert.Null(DBOperation.DBOperate("INSERT INTO 滤器(名称,类别) VALUES('AN69','血滤器')"))
+        Assert.Null(DBOperation.DBOperate("UPDATE 滤器 SET 名称='M100' WHERE 名称='AN69'"))
+        Assert.Equal(1, DBOperation.DBOperate("SELECT * FROM 滤器 WHERE 名称='M100'").Rows.Count)
+        Assert.Null(DBOperation.DBOperate("DELETE FROM 滤器 WHERE 名称='M100'"))
+        Assert.Equal(0, DBOperation.DBOperate("SELECT * FROM 滤器").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub FailureGivesNothing()
+        Assert.Null(DBOperation.DBOperate("SELECT * FROM 没有的表"))
+    End Sub
+
+    <Fact>
+    Public Sub StatisticsGivesTheScalarAndZeroForNoRow()
+        Assert.Equal(5.0F, DBOperation.Statistics("SELECT COUNT(*) FROM 治疗模式"))
+        Assert.Equal(0.0F, DBOperation.Statistics("SELECT 用户名 FROM 用户 WHERE 用户名='无'"))
+    End Sub
+End Class
