@@ -30,9 +30,9 @@ Public Class 查询
         Dim dl As 登录 = New 登录
         YyTB.Text = dl.YyTB.Text
         ' Setting either date fires the ValueChanged handler below, which runs Rqxj and reloads
-        ' the grid. Both are set to Today first so the range check sees no reversed range.
-        KsrqDTP.Value = Today
+        ' the grid. The end is set to Today first so the range check sees no reversed range.
         JsrqDTP.Value = Today
+        KsrqDTP.Value = Today
         sjDGV.DataSource = SjCX()
         '-----------------------------------------------------------------------------------
         Using ms As New IO.MemoryStream(My.Resources.DYtemplate)

@@ -220,6 +220,10 @@ Namespace Sunny.UI
         Public ReadOnly MainTabControl As New UITabControl With {.Dock = DockStyle.Fill}
 
         Public Sub New()
+            ' The pages' own tabs stay hidden: the header's nodes choose the page.
+            MainTabControl.SizeMode = TabSizeMode.Fixed
+            MainTabControl.ItemSize = New Size(0, 1)
+            MainTabControl.Appearance = TabAppearance.FlatButtons
             Controls.Add(MainTabControl)
             Controls.Add(Header)
         End Sub
@@ -301,9 +305,10 @@ Namespace Sunny.UI
         Public Property SymbolNormal As Integer
         Public Property TextAlignment As ContentAlignment
 
+        ''' <summary>Raised for a change once the control is created, not while the designer sets it up.</summary>
         Protected Overrides Sub OnValueChanged(e As EventArgs)
             MyBase.OnValueChanged(e)
-            RaiseEvent ValueChanged(Me, Value)
+            If IsHandleCreated Then RaiseEvent ValueChanged(Me, Value)
         End Sub
     End Class
 

@@ -61,8 +61,11 @@ Public MustInherit Class TestSupport
                         form.Close()
                     ElseIf form.Modal Then
                         handled.Add(form)
-                        If onDialog IsNot Nothing Then onDialog(form)
-                        form.Close()
+                        ' Posted, so that a message box the dialog opens meets this timer again.
+                        form.BeginInvoke(Sub()
+                                             If onDialog IsNot Nothing Then onDialog(form)
+                                             form.Close()
+                                         End Sub)
                     End If
                 Next
             End Sub
