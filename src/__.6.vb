@@ -577,13 +577,13 @@ Partial Public Class 录入
         KnfsCB.DisplayMember = "抗凝方式"
 
         XlqCB.DataSource = Xlq()
-        XlqCB.DisplayMember = "血滤器"
+        XlqCB.DisplayMember = "名称"
 
         XjflqCB.DataSource = Xjflq()
-        XjflqCB.DisplayMember = "血浆分离器"
+        XjflqCB.DisplayMember = "名称"
 
         EjmCB.DataSource = Ejm()
-        EjmCB.DisplayMember = "二级膜"
+        EjmCB.DisplayMember = "名称"
     End Sub
 
 End Class

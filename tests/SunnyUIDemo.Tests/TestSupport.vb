@@ -91,6 +91,34 @@ Public MustInherit Class TestSupport
         GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>Clicks a form's button by its name (some are private to the form).</summary>
+    Protected Shared Sub Press(form As Control, name As String)
+        DirectCast(form.Controls.Find(name, True)(0), Button).PerformClick()
+    End Sub
+
+    ''' <summary>Picks the list item with this text, as a user does.</summary>
+    Protected Shared Sub Choose(list As ComboBox, text As String)
+        list.SelectedIndex = list.FindStringExact(text)
+    End Sub
+
+    ''' <summary>Types one key into a box; True when the box accepts it.</summary>
+    Protected Shared Function Type(box As Control, key As Char) As Boolean
+        Dim args As New KeyPressEventArgs(key)
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, {args})
+        Return Not args.Handled
+    End Function
+
+    ''' <summary>Logs in and opens the main window; returns the page under the given header node.</summary>
+    Protected Function OpenPage(Of T As Form)(node As Integer) As T
+        Login()
+        Dim main As FHeaderMain = Open(New FHeaderMain)
+        Drive(Sub()
+                  main.Header.SelectedIndex = node
+                  Application.DoEvents()
+              End Sub)
+        Return DirectCast(main.MainTabControl.SelectedTab.Controls(0), T)
+    End Function
+
     Public Overridable Sub Dispose() Implements IDisposable.Dispose
         For Each form As Form In opened
             form.Dispose()
