@@ -457,6 +457,7 @@ Public Class 查询
             特殊事件.ZyhTB.Text = sjDGV.Rows(RowIndex).Cells.Item("住院号").Value.ToString
             特殊事件.RqDTP.Value = CDate(sjDGV.Rows(RowIndex).Cells.Item("开始日期").Value.ToString)
             特殊事件.WyzTB.Text = sjDGV.Rows(RowIndex).Cells.Item("唯一值").Value.ToString
+            特殊事件.sjDGV.DataSource = 特殊事件.SjCX()
             特殊事件.ShowDialog()
         Else
             ShowWarningTip("无数据，无需修改！")

@@ -37,7 +37,7 @@ Public Class 特殊事件
             Dim GXDT As DataTable = DBOperate(BcData)
             ShowSuccessTip("添加成功", 1000, True)
             sjDGV.DataSource = SjCX()
-            RqDTP.Value = Now()
+            SjDTP.Value = Now()
             SjnrTB.Text = ""
         End If
     End Sub

@@ -9,11 +9,12 @@ Namespace Global.System.Data.OleDb
 
     Public Class OleDbConnection
         Friend ReadOnly Connection As SqliteConnection
+        Friend ReadOnly File As String
 
         Public Sub New(connectionString As String)
-            Dim file As String = DataFile(connectionString)
-            If Not IO.File.Exists(file) Then CreateDatabase(file)
-            Connection = New SqliteConnection("Data Source=" & file)
+            File = DataFile(connectionString)
+            If Not IO.File.Exists(File) Then CreateDatabase(File)
+            Connection = New SqliteConnection("Data Source=" & File)
         End Sub
 
         ''' <summary>The connection string's Data Source, with |DataDirectory| resolved as ADO.NET does.</summary>
@@ -53,10 +54,57 @@ Namespace Global.System.Data.OleDb
 
     Public Class OleDbCommand
         Friend ReadOnly Command As SqliteCommand
+        ''' <summary>The other database files that the statement names, by the alias they are attached under.</summary>
+        Private ReadOnly attached As New Dictionary(Of String, String)
 
         Public Sub New(commandText As String, connection As OleDbConnection)
-            Command = New SqliteCommand(commandText, connection.Connection)
+            Command = New SqliteCommand(JetSql(commandText, connection), connection.Connection)
         End Sub
+
+        ''' <summary>
+        ''' Jet's forms that SQLite lacks: a table named as path.mdb.table (the open database, or another
+        ''' file attached for the statement), and SELECT ... INTO, which makes the new table.
+        ''' </summary>
+        Private Function JetSql(commandText As String, connection As OleDbConnection) As String
+            Dim sql As String = Regex.Replace(commandText, "(\S+?\.mdb)\.", Function(m)
+                                                                             Dim file As String = ActualPath(m.Groups(1).Value)
+                                                                             If String.Equals(file, connection.File) Then Return "main."
+                                                                             Dim name As String = "db" & attached.Count
+                                                                             attached(name) = file
+                                                                             Return name & "."
+                                                                         End Function, RegexOptions.IgnoreCase)
+            Return Regex.Replace(sql, "^\s*select\s+(.*?)\s+into\s+(\S+)\s+from\s", "CREATE TABLE $2 AS SELECT $1 FROM ", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
+        End Function
+
+        ''' <summary>A path as Windows matches it: slashes either way, and each part in any case.</summary>
+        Private Shared Function ActualPath(windowsPath As String) As String
+            Dim path As String = IO.Path.GetFullPath(windowsPath.Replace("\", "/"))
+            Dim actual As String = "/"
+            For Each part As String In path.Split({"/"c}, StringSplitOptions.RemoveEmptyEntries)
+                Dim match As String = Nothing
+                If Directory.Exists(actual) Then match = Directory.EnumerateFileSystemEntries(actual).FirstOrDefault(Function(entry) String.Equals(IO.Path.GetFileName(entry), part, StringComparison.OrdinalIgnoreCase))
+                actual = If(match, IO.Path.Combine(actual, part))
+            Next
+            Return actual
+        End Function
+
+        Private Function Run(Of T)(execute As Func(Of T)) As T
+            For Each database In attached
+                Using attach As New SqliteCommand("ATTACH DATABASE @file AS " & database.Key, Command.Connection)
+                    attach.Parameters.AddWithValue("@file", database.Value)
+                    attach.ExecuteNonQuery()
+                End Using
+            Next
+            Try
+                Return execute()
+            Finally
+                For Each database In attached
+                    Using detach As New SqliteCommand("DETACH DATABASE " & database.Key, Command.Connection)
+                        detach.ExecuteNonQuery()
+                    End Using
+                Next
+            End Try
+        End Function
 
         Public Property CommandType As CommandType
             Get
@@ -68,11 +116,11 @@ Namespace Global.System.Data.OleDb
         End Property
 
         Public Function ExecuteNonQuery() As Integer
-            Return Command.ExecuteNonQuery()
+            Return Run(AddressOf Command.ExecuteNonQuery)
         End Function
 
         Public Function ExecuteScalar() As Object
-            Return Command.ExecuteScalar()
+            Return Run(AddressOf Command.ExecuteScalar)
         End Function
     End Class
 

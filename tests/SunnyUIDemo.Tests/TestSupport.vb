@@ -108,6 +108,13 @@ Public MustInherit Class TestSupport
         Return Not args.Handled
     End Function
 
+    ''' <summary>Clicks a row of a grid, as a user does.</summary>
+    Protected Shared Sub ClickRow(grid As DataGridView, row As Integer)
+        grid.ClearSelection()
+        grid.Rows(row).Selected = True
+        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {New DataGridViewCellEventArgs(0, row)})
+    End Sub
+
     ''' <summary>Logs in and opens the main window; returns the page under the given header node.</summary>
     Protected Function OpenPage(Of T As Form)(node As Integer) As T
         Login()
