@@ -7,6 +7,11 @@ Public Class RecordsTests
     Private ReadOnly backupFolder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "血液净化临床应用软件数据备份")
     Private ReadOnly importFolder As String = Path.Combine(Environment.CurrentDirectory, "c:")
 
+    ''' <summary>A backup that the user already has is put aside for the test and brought back after it.</summary>
+    Public Sub New()
+        If Directory.Exists(backupFolder) Then Directory.Move(backupFolder, backupFolder & ".before-tests")
+    End Sub
+
     Private Shared Sub AddRecord(user As String, started As String, name As String, number As String, key As String, Optional ended As String = Nothing)
         DBOperation.DBOperate("INSERT INTO 数据(用户1,开始日期,姓名,住院号,性别,年龄,治疗模式,总量,唯一值,结束日期) VALUES('" & user & "','" & started & "','" & name & "','" & number & "','男','50','CHDF','4250','" & key & "'," & If(ended Is Nothing, "NULL", "'" & ended & "'") & ")")
     End Sub
@@ -48,6 +53,7 @@ Public Class RecordsTests
             Directory.Delete(Path.GetDirectoryName(StartupDatabase), True)
         End If
         If Directory.Exists(backupFolder) Then Directory.Delete(backupFolder, True)
+        If Directory.Exists(backupFolder & ".before-tests") Then Directory.Move(backupFolder & ".before-tests", backupFolder)
         If Directory.Exists(importFolder) Then Directory.Delete(importFolder, True)
     End Sub
 
@@ -112,7 +118,7 @@ Public Class RecordsTests
     <Fact>
     Public Sub EditSavesTheEndOfTreatment()
         Dim records As 查询 = OpenRecords()
-        Dim shownName As String = Nothing
+        Dim shownName As String = Nothing, shownDuration As String = Nothing
         Assert.Contains("保存成功", Edit(records, 0, Sub(edit)
                                                        edit.ScTB.Text = "24"
                                                        edit.ZzhylTB.Text = "48000"
@@ -123,12 +129,12 @@ Public Class RecordsTests
 
         Edit(records, 2, Sub(edit)
                              shownName = edit.XmTB.Text
-                             Assert.Equal("", edit.ScTB.Text)
+                             shownDuration = edit.ScTB.Text
                              edit.RB2.Checked = True
                              edit.JjTB.Text = "管路凝血"
                              edit.ScTB.Text = "6"
                          End Sub)
-        Assert.Equal("张三", shownName)
+        Assert.Equal({"张三", ""}, {shownName, shownDuration})
         Assert.Equal("管路凝血", DBOperation.DBOperate("SELECT 结局 FROM 数据 WHERE 唯一值='1'").Rows(0)(0))
     End Sub
 
@@ -152,12 +158,15 @@ Public Class RecordsTests
     Public Sub SpecialEventsAreAddedListedAndDeletedPerRecord()
         Dim records As 查询 = OpenRecords()
         Dim listed As Integer = -1
+        Dim started As Date
         Assert.Contains("添加成功", Events(records, 0, Sub(events)
                                                         events.SjnrTB.Text = "血压下降"
                                                         Press(events, "BcButton")
                                                         listed = events.sjDGV.Rows.Count
+                                                        started = events.RqDTP.Value
                                                     End Sub))
         Assert.Equal(1, listed)
+        Assert.Equal(New Date(2026, 12, 10), started.Date)
         Assert.Equal("2", DBOperation.DBOperate("SELECT 唯一值 FROM 特殊事件").Rows(0)(0))
         Events(records, 2, Sub(events) listed = events.sjDGV.Rows.Count)
         Assert.Equal(0, listed)
@@ -240,7 +249,6 @@ Public Class RecordsTests
     Public Sub RestoreWithoutABackupWarns()
         UseStartupFolder()
         Dim records As 查询 = OpenRecords()
-        If Directory.Exists(backupFolder) Then Directory.Delete(backupFolder, True)
         Assert.Equal({"没有发现可以恢复的数据库！"}, Drive(Sub() Press(records, "HfButton")))
         Assert.Equal(3, Count("数据"))
     End Sub
