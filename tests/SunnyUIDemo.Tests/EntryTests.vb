@@ -180,13 +180,13 @@ Public Class EntryTests
     <Fact>
     Public Sub NumericBoxesTakeOnlyNumbers()
         Dim entry As 录入 = OpenEntry()
-        Assert.True(Type(entry.XbTB, "-"c))
-        Assert.True(Type(entry.XbTB, "5"c))
+        Assert.True(TypeKey(entry.XbTB, "-"c))
+        Assert.True(TypeKey(entry.XbTB, "5"c))
         entry.XbTB.Text = "1.5"
-        Assert.False(Type(entry.XbTB, "."c))
-        Assert.False(Type(entry.XbTB, "-"c))
-        Assert.False(Type(entry.XbTB, "a"c))
-        Assert.True(Type(entry.XbTB, ChrW(8)))
+        Assert.False(TypeKey(entry.XbTB, "."c))
+        Assert.False(TypeKey(entry.XbTB, "-"c))
+        Assert.False(TypeKey(entry.XbTB, "a"c))
+        Assert.True(TypeKey(entry.XbTB, ChrW(8)))
     End Sub
 
     <Fact>

@@ -102,7 +102,7 @@ Public MustInherit Class TestSupport
     End Sub
 
     ''' <summary>Types one key into a box; True when the box accepts it.</summary>
-    Protected Shared Function Type(box As Control, key As Char) As Boolean
+    Protected Shared Function TypeKey(box As Control, key As Char) As Boolean
         Dim args As New KeyPressEventArgs(key)
         GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, {args})
         Return Not args.Handled
