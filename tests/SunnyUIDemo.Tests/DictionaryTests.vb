@@ -5,8 +5,8 @@ Public Class DictionaryTests
     Inherits TestSupport
 
     ''' <summary>Opens the 字典 page and the list on the given tab (0 治疗模式 ... 5 用户).</summary>
-    Private Function OpenList(tab As Integer) As Form
-        Dim dictionary As 字典 = OpenPage(Of 字典)(2)
+    Private Function OpenList(tab As Integer, Optional user As String = "elmevia", Optional password As String = "1") As Form
+        Dim dictionary As 字典 = OpenPage(Of 字典)(2, user, password)
         dictionary.UTC3.SelectedIndex = tab
         Application.DoEvents()
         Return DirectCast(dictionary.UTC3.TabPages(tab).Controls(0), Form)
@@ -119,14 +119,7 @@ Public Class DictionaryTests
     <Fact>
     Public Sub OtherUsersSeeTheNonAdministratorPanel()
         DBOperation.DBOperate("INSERT INTO 用户(用户名,密码,权限) VALUES('doctor','2','医生')")
-        Dim dictionary As 字典
-        Login("doctor", "2")
-        Dim main As FHeaderMain = Open(New FHeaderMain)
-        main.Header.SelectedIndex = 2
-        dictionary = main.MainTabControl.SelectedTab.Controls(0)
-        dictionary.UTC3.SelectedIndex = 5
-        Application.DoEvents()
-        Dim users As Forms.用户 = dictionary.TabPage6.Controls(0)
+        Dim users As Forms.用户 = OpenList(5, "doctor", "2")
         Assert.True(users.UiPanel1.Visible)
         Assert.Equal("非管理员用户，无法操作", users.UiPanel1.Text)
     End Sub

@@ -78,7 +78,7 @@ Public Class MainWindowTests
                                                                personal.edt1Password.Text = old
                                                                personal.edt2Password.Text = new1
                                                                personal.edt3Password.Text = new2
-                                                               DirectCast(personal.Controls.Find("XGButton", True)(0), Button).PerformClick()
+                                                               Press(personal, "XGButton")
                                                            End Sub)
     End Function
 

@@ -116,8 +116,8 @@ Public MustInherit Class TestSupport
     End Sub
 
     ''' <summary>Logs in and opens the main window; returns the page under the given header node.</summary>
-    Protected Function OpenPage(Of T As Form)(node As Integer) As T
-        Login()
+    Protected Function OpenPage(Of T As Form)(node As Integer, Optional user As String = "elmevia", Optional password As String = "1") As T
+        Login(user, password)
         Dim main As FHeaderMain = Open(New FHeaderMain)
         Drive(Sub()
                   main.Header.SelectedIndex = node
