@@ -287,6 +287,23 @@ Namespace Sunny.UI
                 MyBase.DropDownStyle = If(value = UIDropDownStyle.DropDownList, ComboBoxStyle.DropDownList, ComboBoxStyle.DropDown)
             End Set
         End Property
+
+        ''' <summary>An empty text leaves no item selected.</summary>
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(value As String)
+                If String.IsNullOrEmpty(value) Then SelectedIndex = -1
+                MyBase.Text = value
+            End Set
+        End Property
+
+        ''' <summary>A bound list selects its item again when DisplayMember changes, so the handlers see its name.</summary>
+        Protected Overrides Sub OnDisplayMemberChanged(e As EventArgs)
+            MyBase.OnDisplayMemberChanged(e)
+            If DataSource IsNot Nothing AndAlso SelectedIndex >= 0 Then OnSelectedIndexChanged(EventArgs.Empty)
+        End Sub
     End Class
 
     Public Class UIDatePicker

@@ -45,6 +45,8 @@ Public Class EntryTests
     Public Sub EachModeSetsItsFields()
         DBOperation.DBOperate("INSERT INTO 治疗模式(治疗模式) VALUES('HP')")
         Dim entry As 录入 = OpenEntry()
+        Assert.False(entry.HzhybTB.Enabled Or entry.QzhybTB.Enabled Or entry.SjTB.Enabled Or entry.cxTB.Enabled)
+        Assert.True(entry.txyTB.Enabled)
         Choose(entry.ZlmsCB, "CHF")
         Assert.True(entry.HzhybTB.Enabled)
         Assert.False(entry.txyTB.Enabled)
@@ -191,14 +193,25 @@ Public Class EntryTests
 
     <Fact>
     Public Sub SaveInsertsTheRecordThatTheRecordsPageShows()
+        DBOperation.DBOperate("INSERT INTO 滤器(名称,类别) VALUES('AN69','血滤器')")
+        DBOperation.DBOperate("INSERT INTO 滤器(名称,类别) VALUES('PE-2A','血浆分离器')")
+        DBOperation.DBOperate("INSERT INTO 滤器(名称,类别) VALUES('EC-4A','二级膜')")
         Dim entry As 录入 = OpenEntry()
         FillExample(entry)
+        Choose(entry.XlqCB, "AN69")
         Assert.Contains("保存成功", Drive(Sub() Press(entry, "BcButton")))
         Dim row As DataRow = DBOperation.DBOperate("SELECT * FROM 数据").Rows(0)
         Assert.Equal(entry.HC3TB.Text, row("唯一值"))
         Assert.Equal(18, entry.HC3TB.Text.Length)
         Assert.Equal({"elmevia", Today.ToString("yyyy-MM-dd"), "张三", "CHDF", "肝素", "4250", "141.40"},
                      {row("用户1"), row("开始日期"), row("姓名"), row("治疗模式"), row("抗凝方式"), row("总量"), row("钠")})
+        Assert.Equal({"AN69", "", ""}, {row("血滤器"), row("血浆分离器"), row("二级膜")})
+
+        Choose(entry.ZlmsCB, "PE")
+        Choose(entry.XjflqCB, "PE-2A")
+        Drive(Sub() Press(entry, "BcButton"))
+        row = DBOperation.DBOperate("SELECT * FROM 数据 WHERE 治疗模式='PE'").Rows(0)
+        Assert.Equal({"", "PE-2A", ""}, {row("血滤器"), row("血浆分离器"), row("二级膜")})
 
         Dim main As FHeaderMain = entry.ParentForm
         main.Header.SelectedIndex = 1
