@@ -288,13 +288,14 @@ Namespace Sunny.UI
             End Set
         End Property
 
-        ''' <summary>An empty text leaves no item selected.</summary>
+        ''' <summary>An empty text leaves no item selected, also on a bound list, whose position first moves to 0 and may select the first item.</summary>
         Public Overrides Property Text As String
             Get
                 Return MyBase.Text
             End Get
             Set(value As String)
                 If String.IsNullOrEmpty(value) Then SelectedIndex = -1
+                If String.IsNullOrEmpty(value) AndAlso SelectedIndex >= 0 Then SelectedIndex = -1
                 MyBase.Text = value
             End Set
         End Property

@@ -193,6 +193,7 @@ Public Class EntryTests
 
     <Fact>
     Public Sub SaveInsertsTheRecordThatTheRecordsPageShows()
+        DBOperation.DBOperate("INSERT INTO 滤器(名称,类别) VALUES('AV600S','血滤器')")
         DBOperation.DBOperate("INSERT INTO 滤器(名称,类别) VALUES('AN69','血滤器')")
         DBOperation.DBOperate("INSERT INTO 滤器(名称,类别) VALUES('PE-2A','血浆分离器')")
         DBOperation.DBOperate("INSERT INTO 滤器(名称,类别) VALUES('EC-4A','二级膜')")
