@@ -41,10 +41,10 @@ Public Class DBOperation
 
 
             '因为要求可执行INSERT,DELETE,UPDATE语句,所以不能用ADO.NET的填充数据集的方法
-            Dim Str_Arr() As String = SQLString.Split(CChar(" "))
+            Dim Str_Arr() As String = SQLString.Trim.Split(CChar(" "))
 
             ' The first space-separated word, upper-cased, is looked up in this list. A statement
-            ' starting with any of these runs as a change and returns Nothing.
+            ' starting with any of these runs as a change and returns an empty table.
             If InStr("INSERT,DELETE,UPDATE", Str_Arr(0).ToUpper) Then '判断是否是更新数据库的语句
 
                 If acc_Conn.State <> ConnectionState.Open Then
@@ -55,7 +55,7 @@ Public Class DBOperation
                 If acc_Conn.State <> ConnectionState.Closed Then
                     acc_Conn.Close()
                 End If
-                Return Nothing
+                Return New DataTable
             Else
                 Dim DSet As New DataSet
                 Dim Data_Adp As New OleDbDataAdapter
@@ -81,7 +81,10 @@ Public Class DBOperation
             End If
 
         Catch ex As Exception
-            ' Failures return Nothing with no message, the same value a successful change returns.
+            ' Nothing tells a failure. A failed INSERT, DELETE or UPDATE is also shown; other
+            ' statements fail quietly, as the import's SELECT ... INTO and DROP TABLE do when Fill
+            ' runs them a second time.
+            If InStr("INSERT,DELETE,UPDATE", SQLString.Trim.Split(CChar(" "))(0).ToUpper) Then MsgBox(ex.ToString)
             Data_Table = Nothing
         End Try
 

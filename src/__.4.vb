@@ -86,6 +86,14 @@ Public Class 查询
 
     End Sub
 
+    ''' <summary>
+    ''' A reloaded list shows its first row selected, so the buttons act on that row until another
+    ''' is clicked.
+    ''' </summary>
+    Private Sub SjDGV_DataSourceChanged(sender As Object, e As EventArgs) Handles sjDGV.DataSourceChanged
+        RowIndex = 0
+    End Sub
+
     Private Sub ScButton_Click(sender As Object, e As EventArgs) Handles ScButton.Click
         ' All three tests are plain comparisons, so evaluating them all with And cannot throw.
         If RowIndex >= 0 And RowIndex < sjDGV.Rows.Count And sjDGV.Rows.Count > 0 Then
@@ -164,9 +172,8 @@ Public Class 查询
     End Sub
 
     ''' <summary>
-    ''' The two Values carry time of day, and TimeSpan.Days truncates toward zero. Start 10 Jan
-    ''' 16:38 with end 10 Jan 09:00 gives -7.6 h, so Days = 0 and no warning. An end of 9 Jan gives
-    ''' Days = -1 and is reset.
+    ''' Only the dates are compared: an end on the start's day at an earlier hour gives Days = 0 and
+    ''' no warning, and an end on any earlier day gives a negative Days and is reset.
     ''' </summary>
     Private Sub Rqxj()
         Dim ts As TimeSpan
@@ -175,7 +182,7 @@ Public Class 查询
         ls_ksrq = KsrqDTP.Value
         ls_jsrq = JsrqDTP.Value
 
-        ts = ls_jsrq.Subtract(ls_ksrq)
+        ts = ls_jsrq.Date.Subtract(ls_ksrq.Date)
         If ts.Days < 0 Then
             ShowWarningDialog("结束日期不能小于开始日期")
             ' This assignment raises ValueChanged again. The nested Rqxj sees Days = 0, so the
@@ -210,8 +217,8 @@ Public Class 查询
         On Error Resume Next
 
         Dim excel As Object
-        ' This first CreateObject only tests whether Excel can be started. The export itself uses
-        ' the instance created further down.
+        ' This CreateObject tests whether Excel can be started, and the export below uses the same
+        ' instance.
         excel = CreateObject("Excel.Application")
         If Err.Number <> 0 Then
             Err.Clear()
@@ -233,7 +240,7 @@ Public Class 查询
         Dim j As Integer
 
 
-        excelapp = CreateObject("Excel.Application")
+        excelapp = excel
         Xlbook = excelapp.workbooks.add
         XlSheet = Xlbook.worksheets(1)
 
@@ -553,5 +560,7 @@ Public Class 查询
         ' Zoom 1 shows the preview at actual size.
         options.PrintPreviewControl.Zoom = 1
         options.ShowDialog(Me)
+        options.Dispose()
+        ps.PrintDocument.Dispose()
     End Sub
 End Class

@@ -95,7 +95,7 @@ Partial Public Class 录入
                 ' tenth of that; a pump of 150 gives 2250 and 225.
                 FjTB.Text = Format(Val(XbTB.Text) * 60 * 0.25, "0")
                 QjTB.Text = Format(Val(FjTB.Text) * 0.1, "0")
-                If HctTB.Text <> "" And TzTB.Text <> "" Then
+                If HctTB.Text <> "" And TzTB.Text <> "" And Val(FjTB.Text) <> 0 Then
                     If XbCB.Text = "男" Then
                         ' DFPP targets 1.5 times the PE plasma volume, so the 2793 example becomes
                         ' 4189.5.
@@ -463,8 +463,9 @@ Partial Public Class 录入
         End If
 
 
-        ' The lookup uses the key alone, so it rejects only a row carrying this exact timestamp.
-        SqlStr = "SELECT * FROM 数据 WHERE 唯一值='" & SqlText(str) & "'"
+        ' A row with this name and hospital number on this start date is the patient's record for
+        ' that day.
+        SqlStr = "SELECT * FROM 数据 WHERE 姓名='" & SqlText(XmTB.Text) & "' and 住院号='" & SqlText(ZyhTB.Text) & "' and 开始日期='" & RqDTP.Value.ToString("yyyy-MM-dd") & "'"
         Dim Data1 As DataTable = DBOperate(SqlStr)
         If Data1.Rows.Count >= 1 Then
             ShowErrorDialog("该患者当日已有评估数据，如需修改，请点击查询，找到数据后，再点击修改", True)
@@ -489,8 +490,8 @@ Partial Public Class 录入
 '" & SqlText(TgTB.Text) & "','" & SqlText(CaclTB.Text) & "','" & SqlText(MgTB.Text) & "','" & SqlText(HTB.Text) & "','" & SqlText(MjsTB.Text) & "','" & SqlText(XjTB.Text) & "','" & SqlText(AlbTB.Text) & "','" & SqlText(ZlTB.Text) & "',
 '" & SqlText(mGluTB.Text) & "','" & SqlText(mNaTB.Text) & "','" & SqlText(mKTB.Text) & "','" & SqlText(mClTB.Text) & "','" & SqlText(mCaTB.Text) & "','" & SqlText(mMgTB.Text) & "','" & SqlText(mHTB.Text) & "','" & SqlText(str) & "')"
 
-        ShowSuccessTip("保存成功", 1000, True)
         Dim dt As DataTable = DBOperate(SqlStr)
+        If dt IsNot Nothing Then ShowSuccessTip("保存成功", 1000, True)
         Return True
     End Function
 

@@ -103,6 +103,8 @@ Partial Public Class 录入
         previewControl.PrintPreviewControl.Zoom = 1.0
         ' The preview is modal with this page as owner, and the call returns when it closes.
         previewControl.ShowDialog(Me)
+        previewControl.Dispose()
+        printSession.PrintDocument.Dispose()
     End Sub
 
     ''' <summary>
@@ -113,13 +115,13 @@ Partial Public Class 录入
         '控制只可以输入数值或者小数点及删除键,空框时可输入负号
         If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = ChrW(8) Then
             '小数点只能输入一次
-            If e.KeyChar = "." And InStr(CType(sender, TextBox).Text, ".") > 0 Then
+            If e.KeyChar = "." And InStr(CType(sender, Control).Text, ".") > 0 Then
                 ' Handled = True drops the keystroke so it never reaches the box.
                 e.Handled = True
             Else
                 e.Handled = False
             End If
-        ElseIf e.KeyChar = "-" And CType(sender, TextBox).Text = "" Then
+        ElseIf e.KeyChar = "-" And CType(sender, Control).Text = "" Then
             e.Handled = False
         Else
             e.Handled = True

@@ -54,13 +54,17 @@ Public Class 特殊事件
         Next
     End Sub
 
+    Private Sub sjDGV_DataSourceChanged(sender As Object, e As EventArgs) Handles sjDGV.DataSourceChanged
+        RowIndex = -1
+    End Sub
+
     Private Sub scButton_Click(sender As Object, e As EventArgs) Handles scButton.Click
         If RowIndex >= 0 And sjDGV.Rows.Count > 0 Then
             ' Cells are read by name, so 用户 and 时间戳 must stay in the SELECT.
             If sjDGV.Rows(RowIndex).Cells("用户").Value = yhm Then
                 Dim 删除字段 As String = "DELETE FROM 特殊事件 WHERE 时间戳= '" & Replace(Convert.ToString(sjDGV.Rows(RowIndex).Cells("时间戳").Value), "'", "''") & "' "
                 DBOperate(删除字段)
-                RowIndex = 0
+                RowIndex = -1
                 sjDGV.DataSource = SjCX()
             Else
 

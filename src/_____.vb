@@ -86,7 +86,7 @@ Partial Public Class 录入
         ' A zero total is replaced by 1 so the later divisions by zl/1000 stay finite; all
         ' concentrations are then 0.
         If ZlTB.Text = 0 Then zl = 1 Else zl = ZlTB.Text
-        If HTB.Text = "" Or (Val(HzhybTB.Text) + Val(QzhybTB.Text) + Val(txyTB.Text)) = 0 Then
+        If HTB.Text = "" Or (Val(HzhybTB.Text) + Val(QzhybTB.Text) + Val(txyTB.Text)) = 0 Or Val(ZlTB.Text) = Val(HTB.Text) Then
             HbTB.Text = ""
             SjclTB.Text = ""
         Else
@@ -101,6 +101,7 @@ Partial Public Class 录入
         Dim nlls As Double
         If XbTB.Text = "" Or (Val(HzhybTB.Text) + Val(QzhybTB.Text) + Val(txyTB.Text)) = 0 Or HctTB.Text = "" Then
             LgfsTB.Text = ""
+            LHhctTB.Text = ""
         Else
             ' Example: XbTB 150 and Hct 30 give 150*(1-0.3)*60 = 6300.
             nlls = Val(XbTB.Text) * (1 - Val(HctTB.Text) / 100) * 60
@@ -109,7 +110,7 @@ Partial Public Class 录入
             LgfsTB.Text = Format(((Val(HzhybTB.Text) + Val(QzhybTB.Text) + Val(CllTB.Text)) / (nlls + Val(QzhybTB.Text) + Val(Jys4TB.Text))) * 100, "0.0")
             LHhctTB.Text = Format(Val(XbTB.Text) * Val(HctTB.Text) / 100 * 60 / (Val(XbTB.Text) * 60 + Val(Jys4TB.Text) - Val(HzhybTB.Text) - Val(CllTB.Text)) * 100, "0.0")
         End If
-        If TzTB.Text = "" Or (Val(HzhybTB.Text) + Val(QzhybTB.Text) + Val(txyTB.Text)) = 0 Then
+        If TzTB.Text = "" Or (Val(HzhybTB.Text) + Val(QzhybTB.Text) + Val(txyTB.Text)) = 0 Or nlls = 0 Then
             SjzljlTB.Text = ""
         Else
             ' nlls is assigned only in the branch above, so this step has to stay after it.

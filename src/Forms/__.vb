@@ -127,8 +127,12 @@ Public Class 用户
             Del_Record(StrName)
             XG1TB.Text = ""
             DGV1.DataSource = LoadClass()
-            RowIndex = 0
+            RowIndex = -1
         End If
+    End Sub
+
+    Private Sub DGV1_DataSourceChanged(sender As Object, e As EventArgs) Handles DGV1.DataSourceChanged
+        RowIndex = -1
     End Sub
     Function Del_Record(ByVal str As String) As Boolean
         Dim SQLstr As String

@@ -70,8 +70,7 @@ Public Class 血滤器
 
     Public Function Del_Record(ByVal str As String) As Boolean
         Dim delstr As String
-        ' Matches on name alone, so a row with this name in any 类别 is removed.
-        delstr = "DELETE FROM 滤器 WHERE 名称='" & Replace(str, "'", "''") & "'"
+        delstr = "DELETE FROM 滤器 WHERE 类别='血滤器' and 名称='" & Replace(str, "'", "''") & "'"
         DBOperation.DBOperate(delstr)
         Me.ShowSuccessTip("成功删除", 1000, True)
         Return True
@@ -79,15 +78,15 @@ Public Class 血滤器
     Dim RowIndex As Integer
     Private Sub SCButton_Click(sender As Object, e As EventArgs) Handles SCButton.Click
         Dim dt As DataTable
-        ' RowIndex starts at 0 and is reset to 0 after each delete, so deleting without clicking a
-        ' row removes the first row.
+        ' RowIndex is -1 until a row of the list now shown is clicked, so nothing is deleted
+        ' without a click.
         If RowIndex >= 0 And DGV1.Rows.Count > 0 Then
             Dim str As String
             str = Trim(DGV1.Rows(RowIndex).Cells(0).Value)
             Del_Record(str)
             dt = LoadClass()
             DGV1.DataSource = dt
-            RowIndex = 0
+            RowIndex = -1
             Label1.Text = DGV1.Rows.GetRowCount(DataGridViewElementStates.Visible)
 
         End If
@@ -106,6 +105,10 @@ Public Class 血滤器
                 RowIndex = e.RowIndex
             End If
         Next
+    End Sub
+
+    Private Sub DGV1_DataSourceChanged(sender As Object, e As EventArgs) Handles DGV1.DataSourceChanged
+        RowIndex = -1
     End Sub
 
     ''' <summary>

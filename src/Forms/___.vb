@@ -70,7 +70,7 @@ Public Class 二级膜
     Function Del_Record(ByVal str As String) As Boolean
         Dim cmd As String
 
-        cmd = "DELETE FROM 滤器 WHERE 名称='" & Replace(str, "'", "''") & "'"
+        cmd = "DELETE FROM 滤器 WHERE 类别='二级膜' and 名称='" & Replace(str, "'", "''") & "'"
 
         DBOperation.DBOperate(cmd)
         Me.ShowSuccessTip("成功删除")
@@ -78,8 +78,8 @@ Public Class 二级膜
     End Function
     Dim RowIndex As Integer
     Private Sub SCButton_Click(sender As Object, e As EventArgs) Handles SCButton.Click
-        ' RowIndex starts at 0 and is reset to 0 after a delete, so the first row is the target
-        ' until a cell is clicked. The bound check covers a list shrunk by a search or delete.
+        ' RowIndex is -1 until a row of the list now shown is clicked, so nothing is deleted
+        ' without a click.
         If RowIndex >= 0 And DGV1.Rows.Count > 0 And RowIndex < DGV1.Rows.Count Then
             Dim str As String = Trim(DGV1.Rows(RowIndex).Cells(0).Value)
             If str = "4%枸橼酸钠+钙" Or str = "肝素" Or str = "甲磺酸萘莫司他" Or str = "无抗凝" Then
@@ -88,7 +88,7 @@ Public Class 二级膜
             End If
             Del_Record(str)
             DGV1.DataSource = LoadClass()
-            RowIndex = 0
+            RowIndex = -1
             Label1.Text = DGV1.Rows.GetRowCount(DataGridViewElementStates.Visible)
         End If
     End Sub
@@ -104,6 +104,10 @@ Public Class 二级膜
                 RowIndex = e.RowIndex
             End If
         Next
+    End Sub
+
+    Private Sub DGV1_DataSourceChanged(sender As Object, e As EventArgs) Handles DGV1.DataSourceChanged
+        RowIndex = -1
     End Sub
     ''' <summary>
     ''' The search runs on every keystroke, and focus is put back in the box so typing can continue.

@@ -77,8 +77,8 @@ Public Class 治疗模式
     Private RowIndex As Integer
     Private Sub SCButton_Click(sender As Object, e As EventArgs) Handles SCButton.Click
         Dim a As String
-        ' RowIndex starts at 0, so without a click this acts on the first row. A header click
-        ' stores -1, which this check rejects.
+        ' RowIndex is -1 until a row of the list now shown is clicked, and a header click stores
+        ' -1 too, which this check rejects.
         If RowIndex >= 0 And DGV1.Rows.Count > 0 And RowIndex < DGV1.Rows.Count Then
             a = Trim(DGV1.Rows(RowIndex).Cells(0).Value)
             ' These five built-in modes are compared after trimming and are never deleted from
@@ -88,7 +88,7 @@ Public Class 治疗模式
             Else
                 Dim b As Boolean = Del_Record(a)
                 DGV1.DataSource = LoadClass()
-                RowIndex = 0
+                RowIndex = -1
                 Label1.Text = DGV1.Rows.GetRowCount(DataGridViewElementStates.Visible)
             End If
         End If
@@ -107,6 +107,10 @@ Public Class 治疗模式
                 RowIndex = e.RowIndex
             End If
         Next
+    End Sub
+
+    Private Sub DGV1_DataSourceChanged(sender As Object, e As EventArgs) Handles DGV1.DataSourceChanged
+        RowIndex = -1
     End Sub
     Private Sub CXTB_TextChanged(sender As Object, e As EventArgs) Handles CXTB.TextChanged
         ' Searches on every keystroke, then puts focus back on the search box.

@@ -103,8 +103,8 @@ Public Class 抗凝方式
     ''' 删除
     ''' </summary>
     Private Sub SCButton_Click(sender As Object, e As EventArgs) Handles SCButton.Click
-        ' RowIndex starts at 0, so with rows present, delete acts on the first row even before any
-        ' click.
+        ' RowIndex is -1 until a row of the list now shown is clicked, so nothing is deleted
+        ' without a click.
         If RowIndex >= 0 And DGV1.Rows.Count > 0 Then
             ' The name is trimmed before it is compared with the four built-in names.
             Dim str As String = Trim(DGV1.Rows(RowIndex).Cells(0).Value)
@@ -114,8 +114,8 @@ Public Class 抗凝方式
             Else
                 Del_Record(str)
                 DGV1.DataSource = LoadClass()
-                ' After a delete, the next delete without a click targets the first row.
-                RowIndex = 0
+                ' After a delete, the next delete needs a click again.
+                RowIndex = -1
                 Label1.Text = DGV1.Rows.GetRowCount(DataGridViewElementStates.Visible)
             End If
         End If
@@ -133,6 +133,10 @@ Public Class 抗凝方式
                 RowIndex = e.RowIndex
             End If
         Next
+    End Sub
+
+    Private Sub DGV1_DataSourceChanged(sender As Object, e As EventArgs) Handles DGV1.DataSourceChanged
+        RowIndex = -1
     End Sub
 
     ''' <summary>

@@ -74,7 +74,7 @@ Public Class 血浆分离器
     Public Function Del_Record(ByVal str As String) As Boolean
         '删除数据
         Dim sqlStr As String
-        sqlStr = "DELETE FROM 滤器 WHERE 名称='" & Replace(str, "'", "''") & "'"
+        sqlStr = "DELETE FROM 滤器 WHERE 类别='血浆分离器' and 名称='" & Replace(str, "'", "''") & "'"
         DBOperate(sqlStr)
 
         ShowSuccessTip("成功删除", 1000, True)
@@ -84,8 +84,8 @@ Public Class 血浆分离器
     Dim RowIndex As Integer
     Private Sub SCButton_Click(sender As Object, e As EventArgs) Handles SCButton.Click
 
-        ' RowIndex can be stale after a search or reload shrinks the grid, so it is checked
-        ' against the current row count.
+        ' RowIndex is -1 until a row of the list now shown is clicked, so nothing is deleted
+        ' without a click.
         If RowIndex < 0 Or DGV1.Rows.Count <= 0 Or RowIndex >= DGV1.Rows.Count Then
             Exit Sub
         End If
@@ -98,7 +98,7 @@ Public Class 血浆分离器
         End If
         Del_Record(temp)
         DGV1.DataSource = LoadClass()
-        RowIndex = 0
+        RowIndex = -1
         Label1.Text = DGV1.Rows.GetRowCount(DataGridViewElementStates.Visible)
 
     End Sub
@@ -115,6 +115,10 @@ Public Class 血浆分离器
                 RowIndex = e.RowIndex
             End If
         Next
+    End Sub
+
+    Private Sub DGV1_DataSourceChanged(sender As Object, e As EventArgs) Handles DGV1.DataSourceChanged
+        RowIndex = -1
     End Sub
 
     Private Sub CXTB_TextChanged(sender As Object, e As EventArgs) Handles CXTB.TextChanged

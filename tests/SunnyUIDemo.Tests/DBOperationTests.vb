@@ -9,17 +9,22 @@ Public Class DBOperationTests
     End Sub
 
     <Fact>
-    Public Sub ChangesGiveNothingAndTakeEffect()
-        Assert.Null(DBOperation.DBOperate("INSERT INTO 滤器(名称,类别) VALUES('AN69','血滤器')"))
-        Assert.Null(DBOperation.DBOperate("UPDATE 滤器 SET 名称='M100' WHERE 名称='AN69'"))
+    Public Sub ChangesGiveAnEmptyTableAndTakeEffect()
+        Assert.Empty(DBOperation.DBOperate("INSERT INTO 滤器(名称,类别) VALUES('AN69','血滤器')").Rows)
+        Assert.Empty(DBOperation.DBOperate("UPDATE 滤器 SET 名称='M100' WHERE 名称='AN69'").Rows)
         Assert.Equal(1, DBOperation.DBOperate("SELECT * FROM 滤器 WHERE 名称='M100'").Rows.Count)
-        Assert.Null(DBOperation.DBOperate("DELETE FROM 滤器 WHERE 名称='M100'"))
+        Assert.Empty(DBOperation.DBOperate("DELETE FROM 滤器 WHERE 名称='M100'").Rows)
         Assert.Equal(0, DBOperation.DBOperate("SELECT * FROM 滤器").Rows.Count)
     End Sub
 
     <Fact>
-    Public Sub FailureGivesNothing()
+    Public Sub FailureGivesNothingAndAFailedChangeIsShown()
         Assert.Null(DBOperation.DBOperate("SELECT * FROM 没有的表"))
+        Dim result As New DataTable
+        Dim shown As String = Nothing
+        Drive(Sub() result = DBOperation.DBOperate("INSERT INTO 没有的表 VALUES('x')"), onDialog:=Sub(form) shown = form.Text)
+        Assert.Null(result)
+        Assert.NotNull(shown)
     End Sub
 
     <Fact>

@@ -49,8 +49,11 @@ Public Class DictionaryTests
         Assert.Equal({"内置名称，请勿删除"}, Delete(list, builtIn))
         Find(Of TextBox)(list, "CXTB").Text = added
         Assert.Equal({added}, Rows(list))
+        Assert.Empty(Drive(Sub() Press(list, "SCButton")))
+        Assert.Equal({added}, Rows(list))
         Find(Of TextBox)(list, "CXTB").Text = ""
         Assert.Contains("成功删除", Delete(list, added))
+        Assert.Empty(Drive(Sub() Press(list, "SCButton")))
         Assert.Equal(count, Rows(list).Length)
     End Sub
 
@@ -59,6 +62,7 @@ Public Class DictionaryTests
     <InlineData(3, "血浆分离器")>
     <InlineData(4, "二级膜")>
     Public Sub FilterListsAddSearchAndDelete(tab As Integer, kind As String)
+        DBOperation.DBOperate("INSERT INTO 滤器(名称,类别) VALUES('M100','" & If(kind = "二级膜", "血滤器", "二级膜") & "')")
         Dim list As Form = OpenList(tab)
         Assert.Empty(Rows(list))
         Find(Of TextBox)(list, "TJTB").Text = "AN69"
@@ -67,11 +71,15 @@ Public Class DictionaryTests
         Assert.Equal({"你输入的名称已经存在"}, Add(list, "M100"))
         Assert.Equal({"AN69", "M100"}, Rows(list))
         Assert.Equal(2, DBOperation.DBOperate("SELECT * FROM 滤器 WHERE 类别='" & kind & "'").Rows.Count)
+        ClickRow(Find(Of DataGridView)(list, "DGV1"), 0)
         Find(Of TextBox)(list, "CXTB").Text = "M1"
         PressEnter(Find(Of TextBox)(list, "CXTB"))
         Assert.Equal({"M100"}, Rows(list))
+        Assert.Empty(Drive(Sub() Press(list, "SCButton")))
         Assert.Contains("成功删除", Delete(list, "M100"))
-        Assert.Equal(1, DBOperation.DBOperate("SELECT * FROM 滤器").Rows.Count)
+        Assert.Empty(Drive(Sub() Press(list, "SCButton")))
+        Assert.Equal({"AN69"}, Rows(list))
+        Assert.Equal(2, DBOperation.DBOperate("SELECT * FROM 滤器").Rows.Count)
     End Sub
 
     <Fact>
@@ -99,8 +107,10 @@ Public Class DictionaryTests
         users.TJ1TB.Text = "nurse"
         Assert.Equal({"你输入的名称已经存在"}, Drive(Sub() Press(users, "TJButton")))
 
+        ClickRow(users.DGV1, 0)
         users.CXTB.Text = "nur"
         Assert.Equal({"nurse"}, Rows(users))
+        Assert.Empty(Drive(Sub() Press(users, "SCButton")))
         users.CXTB.Text = ""
 
         ClickRow(users.DGV1, 1)
@@ -113,6 +123,7 @@ Public Class DictionaryTests
 
         ClickRow(users.DGV1, 1)
         Assert.Contains("成功删除", Drive(Sub() Press(users, "SCButton")))
+        Assert.Empty(Drive(Sub() Press(users, "SCButton")))
         Assert.Equal({"elmevia"}, Rows(users))
     End Sub
 

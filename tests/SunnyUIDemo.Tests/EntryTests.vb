@@ -72,6 +72,10 @@ Public Class EntryTests
         Assert.True(entry.EjmCB.Enabled And entry.FjTB.Enabled And entry.QjTB.Enabled)
         Assert.Equal("2250", entry.FjTB.Text)
         Assert.Equal("225", entry.QjTB.Text)
+        entry.HctTB.Text = "30"
+        entry.TzTB.Text = "60"
+        entry.XbTB.Text = "0"
+        Assert.Equal({"0", "", ""}, {entry.FjTB.Text, entry.AlbTB.Text, entry.XjTB.Text})
 
         Choose(entry.ZlmsCB, "HP")
         Assert.True(entry.HzhybTB.Enabled And entry.QzhybTB.Enabled And entry.txyTB.Enabled And entry.XlqCB.Enabled And entry.EjmCB.Enabled)
@@ -160,6 +164,8 @@ Public Class EntryTests
         For Each box In {entry.mNaTB, entry.mKTB, entry.mClTB, entry.mCaTB, entry.mMgTB, entry.mHTB, entry.mGluTB}
             Assert.Equal(Color.Black, box.ForeColor)
         Next
+        entry.HctTB.Text = ""
+        Assert.Equal({"", "", ""}, {entry.LgfsTB.Text, entry.LHhctTB.Text, entry.SjzljlTB.Text})
     End Sub
 
     <Fact>
@@ -207,7 +213,9 @@ Public Class EntryTests
         Assert.Equal({"elmevia", Today.ToString("yyyy-MM-dd"), "张三", "CHDF", "肝素", "4250", "141.40"},
                      {row("用户1"), row("开始日期"), row("姓名"), row("治疗模式"), row("抗凝方式"), row("总量"), row("钠")})
         Assert.Equal({"AN69", "", ""}, {row("血滤器"), row("血浆分离器"), row("二级膜")})
+        Assert.Equal({"该患者当日已有评估数据，如需修改，请点击查询，找到数据后，再点击修改"}, Drive(Sub() Press(entry, "BcButton")))
 
+        entry.ZyhTB.Text = "Z002"
         Choose(entry.ZlmsCB, "PE")
         Choose(entry.XjflqCB, "PE-2A")
         Drive(Sub() Press(entry, "BcButton"))

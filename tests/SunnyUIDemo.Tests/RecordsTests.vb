@@ -261,5 +261,10 @@ Public Class RecordsTests
         Dim sheet = records.grid.CurrentWorksheet
         Assert.Equal({"张三", "Z001", "50岁", "CHDF", "4250", "elmevia", "2026-12-01"},
                      {sheet.GetCellData("C3"), sheet.GetCellData("E3"), sheet.GetCellData("I3"), sheet.GetCellData("D5"), sheet.GetCellData("E21"), sheet.GetCellData("D25"), sheet.GetCellData("G25")})
+        ClickRow(records.sjDGV, 1)
+        records.ZyhTB.Text = "Z00"
+        Press(records, "CxButton")
+        Drive(Sub() Press(records, "DyButton"))
+        Assert.Equal(records.sjDGV.Rows(0).Cells("姓名").Value, sheet.GetCellData("C3"))
     End Sub
 End Class
