@@ -31,6 +31,8 @@ Public Class DBOperation
 
     Public Shared Function DBOperate(ByVal SQLString As String) As DataTable
         Dim Data_Table As DataTable
+        '因为要求可执行INSERT,DELETE,UPDATE语句,所以不能用ADO.NET的填充数据集的方法
+        Dim Str_Arr() As String = SQLString.Trim.Split(CChar(" "))
         Try
             Dim str_Conn As String = "Provider = Microsoft.Jet.OLEDB.4.0;Persist Security Info=False;" & _
                                      "Data Source=|DataDirectory|\database\CRRT.mdb"
@@ -39,9 +41,6 @@ Public Class DBOperation
             Dim cmd As OleDbCommand = New OleDbCommand(SQLString, acc_Conn)
             cmd.CommandType = CommandType.Text
 
-
-            '因为要求可执行INSERT,DELETE,UPDATE语句,所以不能用ADO.NET的填充数据集的方法
-            Dim Str_Arr() As String = SQLString.Trim.Split(CChar(" "))
 
             ' The first space-separated word, upper-cased, is looked up in this list. A statement
             ' starting with any of these runs as a change and returns an empty table.
@@ -84,7 +83,7 @@ Public Class DBOperation
             ' Nothing tells a failure. A failed INSERT, DELETE or UPDATE is also shown; other
             ' statements fail quietly, as the import's SELECT ... INTO and DROP TABLE do when Fill
             ' runs them a second time.
-            If InStr("INSERT,DELETE,UPDATE", SQLString.Trim.Split(CChar(" "))(0).ToUpper) Then MsgBox(ex.ToString)
+            If InStr("INSERT,DELETE,UPDATE", Str_Arr(0).ToUpper) Then MsgBox(ex.ToString)
             Data_Table = Nothing
         End Try
 
