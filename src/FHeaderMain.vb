@@ -23,7 +23,7 @@ Public Class FHeaderMain
         Me.Text = "血液净化临床应用软件2.0（" & yymc & "）"
     End Sub
 
-    Private Sub UiLinkLabel1_Click(sender As Object, e As EventArgs) Handles YhmLL.Click
+    Private Sub YhmLL_Click(sender As Object, e As EventArgs) Handles YhmLL.Click
         个人.ShowDialog()
     End Sub
 End Class

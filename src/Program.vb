@@ -7,10 +7,10 @@ Module Program
         Application.EnableVisualStyles()
         Application.SetCompatibleTextRenderingDefault(False)
 
-        Dim a = New 登录
-        Application.Run(a)
+        Dim formLogin = New 登录
+        Application.Run(formLogin)
 
-        Dim isLogged As Boolean = (a.DialogResult = Windows.Forms.DialogResult.OK)
+        Dim isLogged As Boolean = (formLogin.DialogResult = Windows.Forms.DialogResult.OK)
 
         If isLogged Then
             Dim formHeaderMain = New FHeaderMain()

@@ -155,7 +155,7 @@ Public Class 查询
     ''' Range mode turns off the name and admission-number search, because Where1 ignores those
     ''' boxes. Unchecking brings back the full list.
     ''' </summary>
-    Private Sub PgrqCB_ValueChanged(sender As Object, value As Boolean) Handles rqCB.ValueChanged
+    Private Sub RqCB_ValueChanged(sender As Object, value As Boolean) Handles rqCB.ValueChanged
         Call Rqxj()
         If rqCB.Checked = True Then
             XmTB.Enabled = False
@@ -458,7 +458,7 @@ Public Class 查询
 
     End Sub
 
-    Private Sub UiButton1_Click(sender As Object, e As EventArgs) Handles Xg2Button.Click
+    Private Sub Xg2Button_Click(sender As Object, e As EventArgs) Handles Xg2Button.Click
         If RowIndex >= 0 And RowIndex < sjDGV.Rows.Count And sjDGV.Rows.Count > 0 Then
             特殊事件.XmTB.Text = sjDGV.Rows(RowIndex).Cells.Item("姓名").Value.ToString
             特殊事件.ZyhTB.Text = sjDGV.Rows(RowIndex).Cells.Item("住院号").Value.ToString

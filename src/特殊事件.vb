@@ -8,7 +8,7 @@ Public Class 特殊事件
         查询 = form
     End Sub
     '窗体加载
-    Private Sub 修改_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub 特殊事件_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         SjDTP.Value = Now()
         sjDGV.DataSource = SjCX()
         sjDGV.Columns(0).Width = 143

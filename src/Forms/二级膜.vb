@@ -8,7 +8,7 @@ Public Class 二级膜
         ' 在 InitializeComponent() 调用之后添加任何初始化。
         字典 = form
     End Sub
-    Private Sub 入科科室列表_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub 二级膜_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         DGV1.DataSource = LoadClass()
         DGV1.Columns(0).Width = 276
         ' Adding rows by hand is turned off, so this counts only data rows.

@@ -11,7 +11,7 @@ Public Class 抗凝方式
         Me.字典 = form
     End Sub
 
-    Private Sub 入科科室列表_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub 抗凝方式_Load(sender As Object, e As EventArgs) Handles Me.Load
         DGV1.DataSource = LoadClass()
         DGV1.Columns(0).Width = 276
         Label1.Text = DGV1.Rows.GetRowCount(DataGridViewElementStates.Visible)

@@ -7,7 +7,7 @@ Public Class 治疗模式
         Me.字典 = form
     End Sub
 
-    Private Sub 入科科室列表_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub 治疗模式_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         DGV1.DataSource = LoadClass()
         DGV1.Columns(0).Width = 276
         Label1.Text = DGV1.Rows.GetRowCount(DataGridViewElementStates.Visible)

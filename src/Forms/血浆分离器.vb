@@ -11,7 +11,7 @@ Public Class 血浆分离器
         字典 = form
     End Sub
 
-    Private Sub 入科科室列表_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub 血浆分离器_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         DGV1.DataSource = LoadClass()
         DGV1.Columns.Item(0).Width = 276
         ' The label shows how many rows the grid currently displays.

@@ -7,7 +7,7 @@ Public Class 血滤器
         Me.字典 = form                          '将窗体2的地址传向这个窗体；
 
     End Sub
-    Private Sub 入科科室列表_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub 血滤器_Load(sender As Object, e As EventArgs) Handles Me.Load
         Dim dt As DataTable
         dt = LoadClass()
         DGV1.DataSource = dt
