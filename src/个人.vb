@@ -24,8 +24,7 @@ Public Class 个人
             dt = DBOperate(sql)
             If dt.Rows.Count = 1 Then
                 Dim sqlUpdate As String = " UPDATE 用户 SET 密码 ='" & Replace(edt3Password.Text, "'", "''") & "'where 用户名 = '" & Replace(getYhmQx.yhm, "'", "''") & "' and 密码 = '" & Replace(edt1Password.Text, "'", "''") & "' "
-                Dim dtUpdate As DataTable
-                dtUpdate = DBOperate(sqlUpdate)
+                DBOperate(sqlUpdate)
                 ShowSuccessTip("修改成功", 1000, True)
             Else
                 ShowWarningDialog("原密码输入错误！", True)

@@ -38,7 +38,7 @@ Public Class 修改
             ' record's 唯一值 before saving. Single quotes are doubled so typed text stays inside its
             ' SQL string.
             sql = "UPDATE 数据 SET " & "用户2='" & Replace(yhm, "'", "''") & "', " & vbCrLf & "结束日期 ='" & JsrqDTP.Value.ToString("yyyy-MM-dd") & "',时长='" & Replace(ScTB.Text, "'", "''") & "',总置换液量 ='" & Replace(ZzhylTB.Text, "'", "''") & "',总透析液量 ='" & Replace(ZtxylTB.Text, "'", "''") & "',总超滤液量='" & Replace(ZclylTB.Text, "'", "''") & "'," & vbCrLf & "总血浆量='" & Replace(ZxjlTB.Text, "'", "''") & "',总白蛋白量='" & Replace(ZalbTB.Text, "'", "''") & "',总分浆量='" & Replace(ZfjlTB.Text, "'", "''") & "',总弃浆量='" & Replace(ZqjlTB.Text, "'", "''") & "',结局='" & Replace(JjTB.Text, "'", "''") & "' WHERE 唯一值='" & Replace(WyzTB.Text, "'", "''") & "'"
-            Dim da As DataTable = DBOperate(sql)
+            DBOperate(sql)
             ShowSuccessTip("保存成功", 1000, True)
             查询.sjDGV.DataSource = 查询.SjCX()
             Close()

@@ -284,8 +284,7 @@ Public Class 查询
     ''' every column collapse; rows that differ in any column are all kept.
     ''' </summary>
     Private Sub DrButton_Click(sender As Object, e As EventArgs) Handles DrButton.Click
-        Dim Myddress As String = Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\血液净化临床应用软件数据备份\"
-        Dim Sfilepath, Tfilepath As String '源文件和目标文件
+        Dim Sfilepath As String '源文件
         Sfilepath = "c:/CRRT.mdb"
         Dim sfile As New IO.FileInfo(Sfilepath) '创建文件类
 
@@ -389,8 +388,7 @@ Public Class 查询
         Afilepath = Application.StartupPath & "\database\CRRT.mdb"
         Bfilepath = Myddress & "CRRT.mdb"
 
-        Dim afile As New IO.FileInfo(Afilepath) '创建文件类
-        Dim bfile As New IO.FileInfo(Bfilepath)
+        Dim bfile As New IO.FileInfo(Bfilepath) '创建文件类
 
         If bfile.Exists = True Then
             If ShowAskDialog("数据库备份文件已经存在" & vbCrLf & "备份时间:" & bfile.LastWriteTime & vbCrLf & "是否替换？") = True Then
@@ -411,14 +409,12 @@ Public Class 查询
     ''' </summary>
     Private Sub HfButton_Click(sender As Object, e As EventArgs) Handles HfButton.Click
         Dim Myddress As String = Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\血液净化临床应用软件数据备份\"
-        Dim di As New System.IO.DirectoryInfo(Myddress)
 
         Dim Afilepath, Bfilepath As String '源文件和备份文件
         Afilepath = Application.StartupPath & "\database\CRRT.mdb"
         Bfilepath = Myddress & "CRRT.mdb"
 
-        Dim afile As New IO.FileInfo(Afilepath) '创建文件类
-        Dim bfile As New IO.FileInfo(Bfilepath)
+        Dim bfile As New IO.FileInfo(Bfilepath) '创建文件类
 
         If bfile.Exists = False Then
             ShowWarningTip("没有发现可以恢复的数据库！")

@@ -34,7 +34,7 @@ Public Class 特殊事件
             ' 时间戳 is the delete key. Two adds within the same 0.1 ms share one, and a delete then
             ' removes both.
             Dim BcData As String = "INSERT INTO 特殊事件(时间节点,事件内容,唯一值,用户,时间戳) VALUES('" & SjDTP.Value.ToString("yyyy-MM-dd HH:mm") & "','" & Replace(SjnrTB.Text, "'", "''") & "','" & Replace(WyzTB.Text, "'", "''") & "'," & vbCrLf & "'" & Replace(yhm, "'", "''") & "','" & Now().ToString("yyyyMMddHHmmssffff") & "')"
-            Dim GXDT As DataTable = DBOperate(BcData)
+            DBOperate(BcData)
             ShowSuccessTip("添加成功", 1000, True)
             sjDGV.DataSource = SjCX()
             SjDTP.Value = Now()

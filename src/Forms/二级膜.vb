@@ -44,7 +44,7 @@ Public Class 二级膜
             Return False
         Else
             Dim sql1 As String = "INSERT INTO 滤器(名称,类别) VALUES('" + Replace(str, "'", "''") + "','二级膜')"
-            Dim result As DataTable = DBOperation.DBOperate(sql1)
+            DBOperation.DBOperate(sql1)
             Return True
         End If
     End Function

@@ -53,8 +53,7 @@ Public Class 抗凝方式
         If dt3.Rows.Count < 1 Then
             Dim sql3 As String
             sql3 = "INSERT INTO 抗凝方式(抗凝方式) VALUES('" + Replace(str, "'", "''") + "')"
-            Dim dt4 As DataTable
-            dt4 = DBOperate(sql3)
+            DBOperate(sql3)
             Return True
         Else
             ShowWarningDialog("你输入的名称已经存在", True)

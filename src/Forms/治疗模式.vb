@@ -42,8 +42,7 @@ Public Class 治疗模式
             ''存在不存在
             Dim mysql As String
             mysql = "INSERT INTO 治疗模式(治疗模式) VALUES('" & Replace(str, "'", "''") & "')"
-            Dim dt1 As DataTable
-            dt1 = DBOperate(mysql)
+            DBOperate(mysql)
             Return True
         Else
             ShowWarningDialog("你输入的名称已经存在", True)
@@ -56,7 +55,7 @@ Public Class 治疗模式
             ShowWarningDialog("请输入名称!!!", True)
         Else
             Dim str As String = TJTB.Text
-            Dim b As Boolean = Yanzheng(str)
+            Yanzheng(str)
             ' Reloads the full list whether or not the insert ran, so any search filter is
             ' dropped.
             DGV1.DataSource = LoadClass()
@@ -86,7 +85,7 @@ Public Class 治疗模式
             If a = "CHD" Or a = "CHF" Or a = "CHDF" Or a = "PE" Or a = "DFPP" Then
                 ShowWarningDialog("内置名称，请勿删除", True)
             Else
-                Dim b As Boolean = Del_Record(a)
+                Del_Record(a)
                 DGV1.DataSource = LoadClass()
                 RowIndex = -1
                 Label1.Text = DGV1.Rows.GetRowCount(DataGridViewElementStates.Visible)

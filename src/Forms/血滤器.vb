@@ -41,7 +41,7 @@ Public Class 血滤器
             Return False
         Else
             strSQL = "INSERT INTO 滤器(名称,类别) VALUES('" & Replace(str, "'", "''") & "','血滤器')" '插入的SQL语句
-            Dim insertResult As DataTable = DBOperate(strSQL)                       '写入数据库
+            DBOperate(strSQL)                       '写入数据库
         End If
         Return True
     End Function
