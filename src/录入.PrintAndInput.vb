@@ -108,12 +108,12 @@ Partial Public Class 录入
     End Sub
 
     ''' <summary>
-    ''' Shared by every numeric box. It accepts digits, one decimal point and Backspace (ChrW(8)). A
+    ''' Shared by every numeric box. It accepts digits, one decimal point and Backspace. A
     ''' minus sign is accepted only while the box is empty, so it can only come first.
     ''' </summary>
     Private Sub NlTB_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles NlTB.KeyPress, XbTB.KeyPress, HzhybTB.KeyPress, txyTB.KeyPress, TzTB.KeyPress, QzhybTB.KeyPress, HctTB.KeyPress, CllTB.KeyPress, CaclbTB.KeyPress, TgbTB.KeyPress, Jys4TB.KeyPress, Na09TB.KeyPress, Glu5TB.KeyPress, JcyTB.KeyPress, K10TB.KeyPress, TgTB.KeyPress, MgTB.KeyPress, MjsTB.KeyPress, K15TB.KeyPress, CaclTB.KeyPress, HTB.KeyPress, Na10TB.KeyPress, Glu10TB.KeyPress, Glu50TB.KeyPress, FjTB.KeyPress, QjTB.KeyPress, XjTB.KeyPress, MbxjlTB.KeyPress, AlbTB.KeyPress, SjTB.KeyPress, cxTB.KeyPress
         '控制只可以输入数值或者小数点及删除键,空框时可输入负号
-        If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = ChrW(8) Then
+        If Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = ChrW(Keys.Back) Then
             '小数点只能输入一次
             If e.KeyChar = "." And InStr(CType(sender, Control).Text, ".") > 0 Then
                 ' Handled = True drops the keystroke so it never reaches the box.
