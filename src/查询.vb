@@ -103,8 +103,6 @@ Public Class 查询
                 ' The row is deleted by its 唯一值, sent as a quoted text value.
                 strSQL = "DELETE FROM 数据 WHERE 唯一值= '" & sjDGV.Rows(RowIndex).Cells.Item("唯一值").Value & "' "
                 DBOperate(strSQL)
-                ' After the reload, the next button press targets the first row of the new list.
-                RowIndex = 0
                 sjDGV.DataSource = SjCX()
             Else
                 ShowWarningTip("仅能删除自己录入的数据！")

@@ -64,7 +64,6 @@ Public Class 特殊事件
             If sjDGV.Rows(RowIndex).Cells("用户").Value = yhm Then
                 Dim 删除字段 As String = "DELETE FROM 特殊事件 WHERE 时间戳= '" & Replace(Convert.ToString(sjDGV.Rows(RowIndex).Cells("时间戳").Value), "'", "''") & "' "
                 DBOperate(删除字段)
-                RowIndex = -1
                 sjDGV.DataSource = SjCX()
             Else
 

@@ -88,7 +88,6 @@ Public Class 二级膜
             End If
             Del_Record(str)
             DGV1.DataSource = LoadClass()
-            RowIndex = -1
             Label1.Text = DGV1.Rows.GetRowCount(DataGridViewElementStates.Visible)
         End If
     End Sub

@@ -113,8 +113,6 @@ Public Class 抗凝方式
             Else
                 Del_Record(str)
                 DGV1.DataSource = LoadClass()
-                ' After a delete, the next delete needs a click again.
-                RowIndex = -1
                 Label1.Text = DGV1.Rows.GetRowCount(DataGridViewElementStates.Visible)
             End If
         End If

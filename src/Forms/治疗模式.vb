@@ -87,7 +87,6 @@ Public Class 治疗模式
             Else
                 Del_Record(a)
                 DGV1.DataSource = LoadClass()
-                RowIndex = -1
                 Label1.Text = DGV1.Rows.GetRowCount(DataGridViewElementStates.Visible)
             End If
         End If

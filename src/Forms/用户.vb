@@ -127,7 +127,6 @@ Public Class 用户
             Del_Record(StrName)
             XG1TB.Text = ""
             DGV1.DataSource = LoadClass()
-            RowIndex = -1
         End If
     End Sub
 

@@ -98,7 +98,6 @@ Public Class 血浆分离器
         End If
         Del_Record(temp)
         DGV1.DataSource = LoadClass()
-        RowIndex = -1
         Label1.Text = DGV1.Rows.GetRowCount(DataGridViewElementStates.Visible)
 
     End Sub

@@ -86,7 +86,6 @@ Public Class 血滤器
             Del_Record(str)
             dt = LoadClass()
             DGV1.DataSource = dt
-            RowIndex = -1
             Label1.Text = DGV1.Rows.GetRowCount(DataGridViewElementStates.Visible)
 
         End If
