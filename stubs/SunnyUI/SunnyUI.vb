@@ -294,8 +294,11 @@ Namespace Sunny.UI
                 Return MyBase.Text
             End Get
             Set(value As String)
-                If String.IsNullOrEmpty(value) Then SelectedIndex = -1
-                If String.IsNullOrEmpty(value) AndAlso SelectedIndex >= 0 Then SelectedIndex = -1
+                If String.IsNullOrEmpty(value) Then
+                    SelectedIndex = -1
+                    ' On a bound list the first -1 can select the first item; the second clears it.
+                    If SelectedIndex >= 0 Then SelectedIndex = -1
+                End If
                 MyBase.Text = value
             End Set
         End Property
